@@ -117,6 +117,7 @@ Namespace DevComponents.DotNetBar
         Public Property ColorTable As eButtonColor
         Public Property Style As eDotNetBarStyle
 
+        ' Grows to fit its text: Mono draws no text in a button too low for it.
         Public Sub New()
             AutoSize = True
         End Sub
