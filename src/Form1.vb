@@ -11,10 +11,10 @@ Public Class Form1
         Do
             Cursor = Cursors.WaitCursor
             Try
-                ' Both searches begin at the start of the text, so each pass removes the first
-                ' remaining pair.
+                ' The end marker is searched from the start marker on, so each pass removes the
+                ' first remaining pair, even after a stray end marker.
                 Dim tStartIndex As Integer = TextBoxX_Data.Text.IndexOf(TextBoxX2.Text)
-                Dim tEndIndex As Integer = TextBoxX_Data.Text.IndexOf(TextBoxX3.Text)
+                Dim tEndIndex As Integer = TextBoxX_Data.Text.IndexOf(TextBoxX3.Text, tStartIndex)
                 ' The span runs from the start marker through the end of the end marker. For
                 ' example, start 5, end 20 and end marker length 8 give 23 characters.
                 Dim tLength As Integer = tEndIndex - tStartIndex + TextBoxX3.Text.Length

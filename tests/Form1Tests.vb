@@ -85,6 +85,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Remove_EndMarkerBeforeThePair_RemovesThePair()
+        tForm.TextBoxX_Data.Text = "</Notiz>a<Notiz>1</Notiz>b"
+        tForm.ButtonX1.PerformClick()
+        Assert.Equal("</Notiz>ab", tForm.TextBoxX_Data.Text)
+    End Sub
+
+    <Fact>
     Public Sub Open_FillsTheDataAndShowsThePath()
         Dim tPath As String = OpenFile("Text")
         Assert.Equal("Text", tForm.TextBoxX_Data.Text)
