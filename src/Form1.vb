@@ -18,13 +18,15 @@ Public Class Form1
                 ' The span runs from the start marker through the end of the end marker. For
                 ' example, start 5, end 20 and end marker length 8 give 23 characters.
                 Dim tLength As Integer = tEndIndex - tStartIndex + TextBoxX3.Text.Length
+                ' Without an end marker there is no span; a span of no characters (empty markers) would
+                ' loop forever in All mode.
+                If tEndIndex = -1 OrElse tLength = 0 Then Exit Do
                 Dim text As String = TextBoxX_Data.Text.Remove(tStartIndex, tLength)
                 TextBoxX_Data.Text = text
                 If CheckBoxX_Single.Checked = True Then Exit Do
             Catch ex As Exception
-                ' Remove throws once the indices stop forming a valid range, e.g. when IndexOf
-                ' returns -1 because no marker is left. In All mode this catch is the only way out
-                ' of the loop.
+                ' IndexOf throws once no start marker is left, as the end marker is then searched
+                ' from -1.
                 Exit Do
             End Try
         Loop

@@ -74,6 +74,10 @@ Public Class Form1Tests
         tForm.ButtonX1.PerformClick()
         Assert.False(tForm.CheckBoxX_Single.Checked)
         Assert.Equal("abc", tForm.TextBoxX_Data.Text)
+        tForm.TextBoxX2.Text = ""
+        tForm.TextBoxX3.Text = ""
+        tForm.ButtonX1.PerformClick()
+        Assert.Equal("abc", tForm.TextBoxX_Data.Text)
     End Sub
 
     <Fact>
@@ -82,6 +86,9 @@ Public Class Form1Tests
         tForm.TextBoxX2.Text = "<Fehlt>"
         tForm.ButtonX1.PerformClick()
         Assert.Equal("a<Notiz>1</Notiz>b", tForm.TextBoxX_Data.Text)
+        tForm.TextBoxX_Data.Text = "<Fehlt>abc"
+        tForm.ButtonX1.PerformClick()
+        Assert.Equal("<Fehlt>abc", tForm.TextBoxX_Data.Text)
     End Sub
 
     <Fact>
