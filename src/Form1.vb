@@ -18,7 +18,7 @@ Public Class Form1
                 ' The span runs from the start marker through the end of the end marker. For
                 ' example, start 5, end 20 and end marker length 8 give 23 characters.
                 Dim tLength As Integer = tEndIndex - tStartIndex + TextBoxX3.Text.Length
-                ' Without an end marker there is no span; a span of no characters (empty markers) would
+                ' Without an end marker there is no span; a span of no characters (an empty end marker) would
                 ' loop forever in All mode.
                 If tEndIndex = -1 OrElse tLength = 0 Then Exit Do
                 Dim text As String = TextBoxX_Data.Text.Remove(tStartIndex, tLength)
