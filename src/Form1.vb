@@ -21,8 +21,7 @@ Public Class Form1
                 ' Without an end marker there is no span; a span of no characters (an empty end marker) would
                 ' loop forever in All mode.
                 If tEndIndex = -1 OrElse tLength = 0 Then Exit Do
-                Dim text As String = TextBoxX_Data.Text.Remove(tStartIndex, tLength)
-                TextBoxX_Data.Text = text
+                TextBoxX_Data.Text = TextBoxX_Data.Text.Remove(tStartIndex, tLength)
                 If CheckBoxX_Single.Checked = True Then Exit Do
             Catch ex As Exception
                 ' IndexOf throws once no start marker is left, as the end marker is then searched
